@@ -158,8 +158,7 @@ Public Class Traduttore
 
         If LimiteCentinaiaMigliaia = True Then
             Minimo = 100000
-            ' Upper bound is exclusive: the values drawn run from 100000 to 999998.
-            Limite = 999999
+            Limite = 1000000
             Lbl_Limite.Text = 999.999
             Numero = Ran.Next(Minimo, Limite)             'numero da tradurre, entro il limite
             Randomize()
@@ -341,10 +340,8 @@ Public Class Traduttore
             Btn_Verifica.Visible = False
         End If
 
-        ' The exercise only completes when the whole answer equals the label text (all upper case)
-        ' or its all-lower-case form. A mixed-case answer passes every letter check but never
-        ' reaches Controlla.
-        If Txt_Lettere.Text = Lbl_Traduzione.Text Or Txt_Lettere.Text = Testominuscolo Then
+        ' The exercise completes when the whole answer equals the label text, whatever its case.
+        If Txt_Lettere.Text.ToUpper = Testomaiuscolo Then
             Call Controlla()
         End If
 
@@ -400,9 +397,9 @@ Public Class Traduttore
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
 
-        ' Timer1 ticks every 1000 ms. Day and month names follow the current culture, and "hh" is
-        ' a 12-hour clock.
-        Lbl_Data.Text = "Oggi è " & Format(Now(), "dddd, dd MMMM yyyy. ") & "Sono le " & Format(Now(), "hh:mm:ss.")
+        ' Timer1 ticks every 1000 ms. Day and month names follow the current culture, and "HH" is
+        ' a 24-hour clock.
+        Lbl_Data.Text = "Oggi è " & Format(Now(), "dddd, dd MMMM yyyy. ") & "Sono le " & Format(Now(), "HH:mm:ss.")
     End Sub
 
     ''' <summary>
