@@ -1,7 +1,6 @@
 Imports System.Globalization
 Imports System.Reflection
 Imports System.Text.RegularExpressions
-Imports System.Windows.Forms
 Imports WindowsApplication1
 Imports Xunit
 
