@@ -422,8 +422,11 @@ Public Class Traduttore
             CentinaiaMigliaia = Int(Numero / 100000)
         End If
 
-        ' Centinami is the ten-thousands digit. For 258347: (258347 - 200000) / 10000 = 5.
+        ' Centinami starts as the ten-thousands digit. For 258347: (258347 - 200000) / 10000 = 5.
         Centinami = Int(Int(Numero - CentinaiaMigliaia * 100000) / 10000)
+        ' With no ten-thousands, a thousands digit of 8 also starts the next word with an O
+        ' (OTTOMILA), so it takes the elision of Case 8 below: 208000 becomes DUECENT + OTTOMILA.
+        If Centinami = 0 And Int((Numero - CentinaiaMigliaia * 100000) / 1000) = 8 Then Centinami = 8
 
         Select Case CentinaiaMigliaia
             Case Is = 1

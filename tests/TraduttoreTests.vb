@@ -100,6 +100,7 @@ Public Class TraduttoreTests
     <InlineData(300000, "TRECENTOMILA")>
     <InlineData(300500, "TRECENTOMILACINQUECENTO")>
     <InlineData(301000, "TRECENTOUNMILA")>
+    <InlineData(208000, "DUECENTOTTOMILA")>
     <InlineData(380000, "TRECENTOTTANTAMILA")>
     <InlineData(999999, "NOVECENTONOVANTANOVEMILANOVECENTONOVANTANOVE")>
     Public Sub Spelling_FollowsTheRules(numero As Integer, parole As String)
