@@ -135,7 +135,7 @@ Public Class Traduttore
         If LimiteMigliaia = True Then
             Minimo = 1000
             Limite = 10000
-            Lbl_Limite.Text = 9.999
+            Lbl_Limite.Text = "9.999"
             Numero = Ran.Next(Minimo, Limite)             'numero da tradurre, entro il limite
             Randomize()
             Compila()
@@ -145,7 +145,7 @@ Public Class Traduttore
         If LimiteDecineMigliaia = True Then
             Minimo = 10000
             Limite = 100000
-            Lbl_Limite.Text = 99.999
+            Lbl_Limite.Text = "99.999"
             Numero = Ran.Next(Minimo, Limite)             'numero da tradurre, entro il limite
             Randomize()
             ' Five- and six-digit words are long, so the font drops to 14 here. Each call resets
@@ -159,7 +159,7 @@ Public Class Traduttore
         If LimiteCentinaiaMigliaia = True Then
             Minimo = 100000
             Limite = 1000000
-            Lbl_Limite.Text = 999.999
+            Lbl_Limite.Text = "999.999"
             Numero = Ran.Next(Minimo, Limite)             'numero da tradurre, entro il limite
             Randomize()
             Lbl_Traduzione.Font = New Font("Sans Serif", 14)
