@@ -423,7 +423,7 @@ Public Class Traduttore
         End If
 
         ' Centinami starts as the ten-thousands digit. For 258347: (258347 - 200000) / 10000 = 5.
-        Centinami = Int(Int(Numero - CentinaiaMigliaia * 100000) / 10000)
+        Centinami = Int((Numero - CentinaiaMigliaia * 100000) / 10000)
         ' With no ten-thousands, a thousands digit of 8 also starts the next word with an O
         ' (OTTOMILA), so it takes the elision of Case 8 below: 208000 becomes DUECENT + OTTOMILA.
         If Centinami = 0 And Int((Numero - CentinaiaMigliaia * 100000) / 1000) = 8 Then Centinami = 8
@@ -517,17 +517,17 @@ Public Class Traduttore
 
         ' When nothing follows the hundreds of thousands, MILA closes the word here: 300000
         ' becomes TRECENTOMILA.
-        If Numero - Int(CentinaiaMigliaia * 100000) = 0 Then
+        If Numero - CentinaiaMigliaia * 100000 = 0 Then
             Me.Lbl_Traduzione.Text = Me.Lbl_Traduzione.Text & "MILA"
         End If
 
         ' With a remainder of 1 to 999, no lower thousands word will be written, so MILA is added
         ' here. For example, 300500 becomes TRECENTOMILA + CINQUECENTO. From 1000 up, the
         ' thousands routines add the MILA ending themselves.
-        If Numero - Int(CentinaiaMigliaia * 100000) > 0 And Numero - Int(CentinaiaMigliaia * 100000) < 1000 Then
+        If Numero - CentinaiaMigliaia * 100000 > 0 And Numero - CentinaiaMigliaia * 100000 < 1000 Then
             Me.Lbl_Traduzione.Text = Me.Lbl_Traduzione.Text & "MILA"
         End If
-        Numero = Int(Numero - CentinaiaMigliaia * 100000)
+        Numero = Numero - CentinaiaMigliaia * 100000
 
         Call CompilaDecineMigliaia()
 
@@ -730,7 +730,7 @@ Public Class Traduttore
 
         ' When DecineMigliaia is 0 this subtracts nothing, and CompilaMigliaia handles a value of
         ' 1000 to 9999.
-        Numero = Int(Numero - DecineMigliaia * 1000)
+        Numero = Numero - DecineMigliaia * 1000
         Call CompilaMigliaia()
 
     End Sub
@@ -777,7 +777,7 @@ Public Class Traduttore
             Case Is = 9
                 Me.Lbl_Traduzione.Text = Me.Lbl_Traduzione.Text & "NOVEMILA"
         End Select
-        Numero = Int(Numero - Migliaia * 1000)
+        Numero = Numero - Migliaia * 1000
         Call CompilaCentinaia()
     End Sub
 
@@ -796,7 +796,7 @@ Public Class Traduttore
 
         ' Centina is the last two digits, 0 to 99. For 347 it is 47; when there are no hundreds it
         ' equals Numero.
-        Centina = Int(Numero - Centinaia * 100)
+        Centina = Numero - Centinaia * 100
 
         Select Case Centinaia
             Case Is = 1
@@ -1048,7 +1048,7 @@ Public Class Traduttore
                 End Select
 
         End Select
-        Numero = Int(Numero - Centinaia * 100)
+        Numero = Numero - Centinaia * 100
         Call CompilaDecine()
 
     End Sub
@@ -1067,7 +1067,7 @@ Public Class Traduttore
                 Case Is = 1
                     ' For the teens, Numero - 10 gives the units digit, which picks the single
                     ' word DIECI to DICIANNOVE.
-                    Decina = Int(Numero - 10)
+                    Decina = Numero - 10
                     Select Case Decina
                         Case Is = 0
                             Me.Lbl_Traduzione.Text = Me.Lbl_Traduzione.Text & "DIECI"
@@ -1094,7 +1094,7 @@ Public Class Traduttore
                     ' it.
                     Numero = 0
                 Case Is = 2
-                    Decina = Int(Numero - 20)
+                    Decina = Numero - 20
                     Select Case Decina
                         Case Is = 0
                             Me.Lbl_Traduzione.Text = Me.Lbl_Traduzione.Text & "VENTI"
@@ -1111,7 +1111,7 @@ Public Class Traduttore
                     End Select
 
                 Case Is = 3
-                    Decina = Int(Numero - 30)
+                    Decina = Numero - 30
                     Select Case Decina
                         Case Is = 0
                             Me.Lbl_Traduzione.Text = Me.Lbl_Traduzione.Text & "TRENTA"
@@ -1126,7 +1126,7 @@ Public Class Traduttore
                             Me.Lbl_Traduzione.Text = Me.Lbl_Traduzione.Text & "TRENTA"
                     End Select
                 Case Is = 4
-                    Decina = Int(Numero - 40)
+                    Decina = Numero - 40
                     Select Case Decina
                         Case Is = 0
                             Me.Lbl_Traduzione.Text = Me.Lbl_Traduzione.Text & "QUARANTA"
@@ -1141,7 +1141,7 @@ Public Class Traduttore
                             Me.Lbl_Traduzione.Text = Me.Lbl_Traduzione.Text & "QUARANTA"
                     End Select
                 Case Is = 5
-                    Decina = Int(Numero - 50)
+                    Decina = Numero - 50
                     Select Case Decina
                         Case Is = 0
                             Me.Lbl_Traduzione.Text = Me.Lbl_Traduzione.Text & "CINQUANTA"
@@ -1156,7 +1156,7 @@ Public Class Traduttore
                             Me.Lbl_Traduzione.Text = Me.Lbl_Traduzione.Text & "CINQUANTA"
                     End Select
                 Case Is = 6
-                    Decina = Int(Numero - 60)
+                    Decina = Numero - 60
                     Select Case Decina
                         Case Is = 0
                             Me.Lbl_Traduzione.Text = Me.Lbl_Traduzione.Text & "SESSANTA"
@@ -1171,7 +1171,7 @@ Public Class Traduttore
                             Me.Lbl_Traduzione.Text = Me.Lbl_Traduzione.Text & "SESSANTA"
                     End Select
                 Case Is = 7
-                    Decina = Int(Numero - 70)
+                    Decina = Numero - 70
                     Select Case Decina
                         Case Is = 0
                             Me.Lbl_Traduzione.Text = Me.Lbl_Traduzione.Text & "SETTANTA"
@@ -1186,7 +1186,7 @@ Public Class Traduttore
                             Me.Lbl_Traduzione.Text = Me.Lbl_Traduzione.Text & "SETTANTA"
                     End Select
                 Case Is = 8
-                    Decina = Int(Numero - 80)
+                    Decina = Numero - 80
                     Select Case Decina
                         Case Is = 0
                             Me.Lbl_Traduzione.Text = Me.Lbl_Traduzione.Text & "OTTANTA"
@@ -1201,7 +1201,7 @@ Public Class Traduttore
                             Me.Lbl_Traduzione.Text = Me.Lbl_Traduzione.Text & "OTTANTA"
                     End Select
                 Case Is = 9
-                    Decina = Int(Numero - 90)
+                    Decina = Numero - 90
                     Select Case Decina
                         Case Is = 0
                             Me.Lbl_Traduzione.Text = Me.Lbl_Traduzione.Text & "NOVANTA"
