@@ -176,8 +176,6 @@ Public Class Traduttore
     End Sub
 
     Private Sub Compila()                          ' compila il numero da tradurre 
-        Txt_Numero.Text = Numero
-
         ' The group separator comes from the current culture: 12345 is shown as 12,345 or 12.345.
         Txt_Numero.Text = Format(Numero, "###,###,###")
 
