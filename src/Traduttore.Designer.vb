@@ -32,7 +32,7 @@ Partial Class Traduttore
         Me.Lbl_Conferma = New System.Windows.Forms.Label()
         Me.Btn_Soluzione = New System.Windows.Forms.Button()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
-        Me.StrumentiToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.LimitiToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Mnu_Unita = New System.Windows.Forms.ToolStripMenuItem()
         Me.Mnu_Decine = New System.Windows.Forms.ToolStripMenuItem()
         Me.Mnu_Centinaia = New System.Windows.Forms.ToolStripMenuItem()
@@ -42,7 +42,7 @@ Partial Class Traduttore
         Me.GuidatoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Mnu_ConGuida = New System.Windows.Forms.ToolStripMenuItem()
         Me.Mnu_SenzaGuida = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AiutoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.toolStripSeparator5 = New System.Windows.Forms.ToolStripSeparator()
         Me.InformazionisuToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.StatusStrip1 = New System.Windows.Forms.StatusStrip()
@@ -161,20 +161,20 @@ Partial Class Traduttore
         'MenuStrip1
         '
         Me.MenuStrip1.BackColor = System.Drawing.SystemColors.ButtonFace
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.StrumentiToolStripMenuItem, Me.GuidatoToolStripMenuItem, Me.ToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.LimitiToolStripMenuItem, Me.GuidatoToolStripMenuItem, Me.AiutoToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(1184, 24)
         Me.MenuStrip1.TabIndex = 9
         Me.MenuStrip1.Text = "MenuStrip1"
         '
-        'StrumentiToolStripMenuItem
+        'LimitiToolStripMenuItem
         '
-        Me.StrumentiToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Mnu_Unita, Me.Mnu_Decine, Me.Mnu_Centinaia, Me.Mnu_Migliaia, Me.Mnu_DecineMigliaia, Me.Mnu_CentinaiaMigliaia})
-        Me.StrumentiToolStripMenuItem.Name = "StrumentiToolStripMenuItem"
-        Me.StrumentiToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Alt Or System.Windows.Forms.Keys.L), System.Windows.Forms.Keys)
-        Me.StrumentiToolStripMenuItem.Size = New System.Drawing.Size(49, 20)
-        Me.StrumentiToolStripMenuItem.Text = "&Limiti"
+        Me.LimitiToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Mnu_Unita, Me.Mnu_Decine, Me.Mnu_Centinaia, Me.Mnu_Migliaia, Me.Mnu_DecineMigliaia, Me.Mnu_CentinaiaMigliaia})
+        Me.LimitiToolStripMenuItem.Name = "LimitiToolStripMenuItem"
+        Me.LimitiToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Alt Or System.Windows.Forms.Keys.L), System.Windows.Forms.Keys)
+        Me.LimitiToolStripMenuItem.Size = New System.Drawing.Size(49, 20)
+        Me.LimitiToolStripMenuItem.Text = "&Limiti"
         '
         'Mnu_Unita
         '
@@ -239,12 +239,12 @@ Partial Class Traduttore
         Me.Mnu_SenzaGuida.Size = New System.Drawing.Size(180, 22)
         Me.Mnu_SenzaGuida.Text = "&Senza Guida"
         '
-        'ToolStripMenuItem
+        'AiutoToolStripMenuItem
         '
-        Me.ToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.toolStripSeparator5, Me.InformazionisuToolStripMenuItem})
-        Me.ToolStripMenuItem.Name = "ToolStripMenuItem"
-        Me.ToolStripMenuItem.Size = New System.Drawing.Size(24, 20)
-        Me.ToolStripMenuItem.Text = "&?"
+        Me.AiutoToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.toolStripSeparator5, Me.InformazionisuToolStripMenuItem})
+        Me.AiutoToolStripMenuItem.Name = "AiutoToolStripMenuItem"
+        Me.AiutoToolStripMenuItem.Size = New System.Drawing.Size(24, 20)
+        Me.AiutoToolStripMenuItem.Text = "&?"
         '
         'toolStripSeparator5
         '
@@ -477,10 +477,10 @@ Partial Class Traduttore
     Friend WithEvents Lbl_Conferma As System.Windows.Forms.Label
     Friend WithEvents Btn_Soluzione As System.Windows.Forms.Button
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
-    Friend WithEvents StrumentiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LimitiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Mnu_Unita As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Mnu_Decine As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AiutoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents toolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents InformazionisuToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip

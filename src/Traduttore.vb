@@ -372,7 +372,7 @@ Public Class Traduttore
 
     End Sub
 
-    Private Sub StrumentiToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StrumentiToolStripMenuItem.Click
+    Private Sub LimitiToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LimitiToolStripMenuItem.Click
 
     End Sub
 
