@@ -52,8 +52,8 @@ Partial Class Traduttore
         Me.Lbl_Euro2 = New System.Windows.Forms.Label()
         Me.Txt_Numero = New System.Windows.Forms.TextBox()
         Me.Lbl_Limite = New System.Windows.Forms.Label()
-        Me.Label3 = New System.Windows.Forms.Label()
-        Me.Label4 = New System.Windows.Forms.Label()
+        Me.Lbl_EuroNumero = New System.Windows.Forms.Label()
+        Me.Lbl_TestoLimite = New System.Windows.Forms.Label()
         Me.Lbl_Guida = New System.Windows.Forms.Label()
         Me.Btn_Esci = New System.Windows.Forms.Button()
         Me.Lbl_Nuovo = New System.Windows.Forms.Label()
@@ -317,23 +317,23 @@ Partial Class Traduttore
         Me.Lbl_Limite.Size = New System.Drawing.Size(70, 13)
         Me.Lbl_Limite.TabIndex = 17
         '
-        'Label3
+        'Lbl_EuroNumero
         '
-        Me.Label3.Font = New System.Drawing.Font("Microsoft Sans Serif", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label3.Location = New System.Drawing.Point(87, 199)
-        Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(22, 38)
-        Me.Label3.TabIndex = 18
-        Me.Label3.Text = "€"
+        Me.Lbl_EuroNumero.Font = New System.Drawing.Font("Microsoft Sans Serif", 20.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Lbl_EuroNumero.Location = New System.Drawing.Point(87, 199)
+        Me.Lbl_EuroNumero.Name = "Lbl_EuroNumero"
+        Me.Lbl_EuroNumero.Size = New System.Drawing.Size(22, 38)
+        Me.Lbl_EuroNumero.TabIndex = 18
+        Me.Lbl_EuroNumero.Text = "€"
         '
-        'Label4
+        'Lbl_TestoLimite
         '
-        Me.Label4.AutoSize = True
-        Me.Label4.Location = New System.Drawing.Point(38, 656)
-        Me.Label4.Name = "Label4"
-        Me.Label4.Size = New System.Drawing.Size(34, 13)
-        Me.Label4.TabIndex = 19
-        Me.Label4.Text = "Limite"
+        Me.Lbl_TestoLimite.AutoSize = True
+        Me.Lbl_TestoLimite.Location = New System.Drawing.Point(38, 656)
+        Me.Lbl_TestoLimite.Name = "Lbl_TestoLimite"
+        Me.Lbl_TestoLimite.Size = New System.Drawing.Size(34, 13)
+        Me.Lbl_TestoLimite.TabIndex = 19
+        Me.Lbl_TestoLimite.Text = "Limite"
         '
         'Lbl_Guida
         '
@@ -437,8 +437,8 @@ Partial Class Traduttore
         Me.Controls.Add(Me.Lbl_Nuovo)
         Me.Controls.Add(Me.Btn_Esci)
         Me.Controls.Add(Me.Lbl_Guida)
-        Me.Controls.Add(Me.Label4)
-        Me.Controls.Add(Me.Label3)
+        Me.Controls.Add(Me.Lbl_TestoLimite)
+        Me.Controls.Add(Me.Lbl_EuroNumero)
         Me.Controls.Add(Me.Lbl_Limite)
         Me.Controls.Add(Me.Txt_Numero)
         Me.Controls.Add(Me.Lbl_Euro2)
@@ -496,8 +496,8 @@ Partial Class Traduttore
     Friend WithEvents Mnu_Centinaia As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Mnu_Migliaia As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Mnu_DecineMigliaia As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents Label3 As System.Windows.Forms.Label
-    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_EuroNumero As System.Windows.Forms.Label
+    Friend WithEvents Lbl_TestoLimite As System.Windows.Forms.Label
     Friend WithEvents Lbl_Guida As System.Windows.Forms.Label
     Friend WithEvents Btn_Esci As System.Windows.Forms.Button
     Friend WithEvents Lbl_Nuovo As System.Windows.Forms.Label
